@@ -259,24 +259,12 @@ Partial Public Class Hlavni
     End Sub
 
     'Funkce vrací hodnotu ze serveru, jak velký soubor chce stáhnout.
-    Private Function CheckSizeOnWeb(ByVal linkAdress As String) As Integer
+    Public Function CheckSizeOnWeb(ByVal linkAdress As String) As Integer
         ' A failed request, a non-HTTP response or a size over 2,147,483,647 bytes (CInt
         ' overflows) ends in the Catch. The function then returns 0, so the caller shows "0 MB"
         ' rather than stopping.
         Try
-            'Vytvoří žádost o stažení
-            Dim Request As WebRequest = WebRequest.Create(linkAdress)
-            ' With a proxy, the name and password go only to the proxy. Without one, the current
-            ' Windows credentials are sent to the target server.
-            If MameProxy = True Then
-                'Připojí se s využitím proxy
-                Dim Proxy As New WebProxy(ProxyServer)
-                Request.Proxy = Proxy
-                Dim NC As New NetworkCredential(ProxyJmeno, ProxyPass)
-                Request.Proxy.Credentials = NC
-            Else
-                Request.Credentials = CredentialCache.DefaultCredentials
-            End If
+            Dim Request As WebRequest = VytvorZadost(linkAdress)
 
             'Uloží si data odezvy serveru
             Dim Response As HttpWebResponse = Request.GetResponse
@@ -294,6 +282,24 @@ Partial Public Class Hlavni
         End Try
     End Function
 
+    'Funkce vytvoří žádost o soubor na serveru, s proxy serverem, pokud ho uživatel zvolil.
+    Private Function VytvorZadost(ByVal linkAdress As String) As WebRequest
+        'Vytvoří žádost o stažení
+        Dim Request As WebRequest = WebRequest.Create(linkAdress)
+        ' With a proxy, the name and password go only to the proxy. Without one, the current
+        ' Windows credentials are sent to the target server.
+        If MameProxy = True Then
+            'Připojí se s využitím proxy
+            Dim Proxy As New WebProxy(ProxyServer)
+            Request.Proxy = Proxy
+            Dim NC As New NetworkCredential(ProxyJmeno, ProxyPass)
+            Request.Proxy.Credentials = NC
+        Else
+            Request.Credentials = CredentialCache.DefaultCredentials
+        End If
+        Return Request
+    End Function
+
 #End Region
 
 #Region "Metody ke Krok č.4"
@@ -301,6 +307,350 @@ Partial Public Class Hlavni
         DesignProgressStep(3)
     End Sub
 
+    Private Sub nextDownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nextDownload.Click
+        '================================== Vytvoří složku pro instalaci ==================================
+        Try
+            Directory.CreateDirectory(CestaKInstalaci)
+        Catch ex As Exception
+            DetailLog(ErrorFolder, ex.Message)
+            MsgBox(ErrorFolder, vbCritical)
+            Exit Sub
+        End Try
+
+        '================================== Stáhne chybějící součásti ==================================
+        Dim LinkProgram As String = LinkProgram_Omez
+        If FullInstall = True Then
+            LinkProgram = LinkProgram_Full
+        End If
+        If MamePDF = False AndAlso StahniSoubor(LinkPDF, prgDownPDF, lblSpeedPDF, speedPDF, lblStazenoPDF) = False Then Exit Sub
+        If MameIE = False AndAlso StahniSoubor(LinkInternetExplorer, prgDownIE, lblSpeedIE, speedIE, lblStazenoIE) = False Then Exit Sub
+        If FullInstall = True AndAlso MameSQL = False AndAlso StahniSoubor(AktivniLinkMSSQL, prgDownSQL, lblSpeedSQL, speedSQL, lblStazenoSQL) = False Then Exit Sub
+        For Each Link As String In New String() {LinkProgram, LinkUninstall, LinkDLL}
+            If StahniSoubor(Link, prgDownProgram, lblSpeedProgram, speedProgram, lblStazenoProgram) = False Then Exit Sub
+        Next
+
+        '================================== Krok č.5: nainstaluje stažené součásti ==================================
+        DesignProgressStep(5)
+        pInstSQL.Visible = FullInstall
+        pInstSQL2.Visible = FullInstall
+        Instaluj(MamePDF, LinkPDF, lblInstallPDF, prgInstallPDF)
+        Instaluj(MameIE, LinkInternetExplorer, lblInstallIE, prgInstallIE)
+        If FullInstall = True Then
+            Instaluj(MameSQL, AktivniLinkMSSQL, lblInstallSQL, prgInstallSQL)
+        End If
+        Instaluj(False, LinkProgram, lblInstallProgram, prgInstallProgram)
+        Instaluj(False, LinkDLL, lblInstallProgram, prgInstallProgram)
+
+        '================================== Krok č.6: závěrečná kontrola ==================================
+        Dim MeliJsmeIE As Boolean = MameIE
+        ZjistiKomponenty()
+        MameProgram = File.Exists(Path.Combine(CestaKInstalaci, SouborProgramu()))
+        DetailLog("Program nainstalován", MameProgram)
+        DesignProgressStep(6)
+        imgPDFok.Visible = MamePDF
+        imgPDFcancel.Visible = Not MamePDF
+        imgIEok.Visible = MameIE
+        imgIEcancel.Visible = Not MameIE
+        panelFSQL.Visible = FullInstall
+        imgSQLok.Visible = MameSQL
+        imgSQLcancel.Visible = Not MameSQL
+        imgProgramOK.Visible = MameProgram
+        imgProgramCancel.Visible = Not MameProgram
+        'Po instalaci Internet Exploreru je potřeba restartovat počítač
+        lblError.Text = RestartNeed
+        lblError.Visible = Not MeliJsmeIE
+        DesignProgressStep(7)
+    End Sub
+
+    'Stáhne soubor do složky pro instalaci, průběh ukazuje v daném progresbaru a rychlost v kb/s.
+    Private Function StahniSoubor(ByVal linkAdress As String, ByVal prgDown As ProgressBar, ByVal lblSpeed As Label, ByVal speed As Label, ByVal lblStazeno As Label) As Boolean
+        Try
+            WReq = VytvorZadost(linkAdress)
+            WRes = WReq.GetResponse
+            Delka = WRes.ContentLength
+            StreamFile = New FileStream(Path.Combine(CestaKInstalaci, Path.GetFileName(linkAdress)), FileMode.Create)
+            Dim Odezva As Stream = WRes.GetResponseStream
+            ReDim buffe(8191)
+            pozice = 0
+            last = 0
+            lastUpdate = DateTime.Now
+            prgDown.Maximum = 100
+            prgDown.Value = 0
+            Do
+                kroku = Odezva.Read(buffe, 0, buffe.Length)
+                If kroku = 0 Then Exit Do
+                StreamFile.Write(buffe, 0, kroku)
+                pozice += kroku
+                If Delka > 0 Then prgDown.Value = CInt(pozice * 100 / Delka)
+                'Rychlost se přepočítá jednou za sekundu a na konci stahování
+                If (DateTime.Now - lastUpdate).TotalSeconds >= 1 Or pozice = Delka Then
+                    speed.Text = Math.Round((pozice - last) / 1024 / Math.Max((DateTime.Now - lastUpdate).TotalSeconds, 0.001)) & " kb/s"
+                    last = pozice
+                    lastUpdate = DateTime.Now
+                    Application.DoEvents()
+                End If
+            Loop
+            StreamFile.Close()
+            WRes.Close()
+            prgDown.Value = 100
+            lblSpeed.Visible = False
+            speed.Visible = False
+            lblStazeno.Visible = True
+            DetailLog("Staženo", linkAdress)
+            Return True
+        Catch ex As Exception
+            If StreamFile IsNot Nothing Then StreamFile.Close()
+            DetailLog(ChybaPriStahovani & " Link: '" & linkAdress & "'. Chyba", ex.Message)
+            MsgBox(ChybaPriStahovani, vbCritical)
+            Return False
+        End Try
+    End Function
+
+#End Region
+
+#Region "Metody ke Krok č.5"
+    'Spustí instalátor součásti a počká, až skončí. Součást, která už je nainstalovaná, se neinstaluje.
+    Private Sub Instaluj(ByVal Mame As Boolean, ByVal linkAdress As String, ByVal lblStav As Label, ByVal prgInstall As ProgressBar)
+        If Mame = True Then
+            lblStav.Text = Nainstalovano
+        Else
+            lblStav.Text = Instaluji
+            Application.DoEvents()
+            Dim Proces As Process = Spust(Path.GetFileName(linkAdress))
+            lblStav.Text = CekamInstall
+            Application.DoEvents()
+            Proces.WaitForExit()
+            DetailLog("Instalace skončila s kódem", Proces.ExitCode)
+            lblStav.Text = DokoncenInstall
+        End If
+        prgInstall.Style = ProgressBarStyle.Blocks
+        prgInstall.Value = prgInstall.Maximum
+    End Sub
+
+    'Spustí soubor ze složky pro instalaci, která je i jeho pracovní složkou.
+    Private Function Spust(ByVal soubor As String) As Process
+        Dim Proces As New Process
+        Proces.StartInfo.FileName = Path.Combine(CestaKInstalaci, soubor)
+        Proces.StartInfo.WorkingDirectory = CestaKInstalaci
+        DetailLog("Spouštím", Proces.StartInfo.FileName)
+        Proces.Start()
+        Return Proces
+    End Function
+
+    'Soubor programu, který instalace nainstaluje: kompletní nebo omezená verze.
+    Private Function SouborProgramu() As String
+        If FullInstall = True Then
+            Return JmenoProgramu & ".exe"
+        End If
+        Return JmenoSouboruProOmezenouVerzi & ".exe"
+    End Function
+#End Region
+
+#Region "Metody ke Krok č.7"
+    Private Sub buttonFinish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonFinish.Click
+        If chkFOtevrit.Checked = True Then
+            'Otevře složku s programem tak, jak složky otevírá systém
+            Process.Start(CestaKInstalaci)
+        End If
+        If chkFPortex.Checked = True Then
+            Spust(SouborProgramu())
+        End If
+        DetailLogOnlyText("Instalace ukončena")
+        objWriter.Close()
+        Me.Close()
+    End Sub
+#End Region
+
+#Region "Obecné metody"
+    Private Sub Hlavni_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'Log instalace je v dočasné složce uživatele
+        objWriter = New StreamWriter(Path.Combine(Path.GetTempPath, "InstallEviNor.log"))
+        objWriter.AutoFlush = True
+        WindowsVersion = My.Computer.Info.OSFullName
+        DetailLog("Operační systém", WindowsVersion & " " & ServicePack)
+        If CodeJazyku = "ces" Then
+            NastavJazyk("CZ")
+        Else
+            NastavJazyk("EN")
+        End If
+        ZjistiKomponenty()
+        'Okno má velikost jednoho kroku: levé menu vedle nadpisu nad panelem kroku
+        Me.ClientSize = New Size(panelLeft.Width + panelWelcome.Width, Panel1.Height + panelWelcome.Height)
+        DesignProgressStep(1)
+    End Sub
+
+    'Zjistí z registru, které součásti už jsou nainstalované.
+    Private Sub ZjistiKomponenty()
+        MamePDF = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Adobe\Acrobat Reader") IsNot Nothing
+        MameIE = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Internet Explorer") IsNot Nothing
+        MameSQL = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Microsoft SQL Server") IsNot Nothing
+        DetailLog("PDF prohlížeč", MamePDF)
+        DetailLog("Internet Explorer", MameIE)
+        DetailLog("MSSQL Server", MameSQL)
+    End Sub
+
+    'Zapíše do logu text a hodnotu.
+    Public Sub DetailLog(ByVal text As String, ByVal hodnota As String)
+        objWriter.WriteLine(text & ": " & hodnota)
+    End Sub
+
+    'Zapíše do logu jen text.
+    Public Sub DetailLogOnlyText(ByVal text As String)
+        objWriter.WriteLine(text)
+    End Sub
+
+    'Zobrazí daný krok průvodce (1 až 7) a vyznačí ho v levém menu.
+    Public Sub DesignProgressStep(ByVal krok As Integer)
+        Dim Panely() As Panel = {panelWelcome, panelMethod, panelCheck, panelDownload, panelInstall, panelFControl, panelFControl}
+        Dim Menu() As Panel = {pnlWelcome, pnlZpusob, pnlReq, pnlDownload, pnlInstall, pnlFinalControl, pnlFinish}
+        Dim Nadpisy() As String = {Vitejte, Zpusob, Potrebne, Downloading, Install, FControl, Finish}
+        CisloProgresiku = krok
+        For i As Integer = 0 To 6
+            Panely(i).Visible = False
+            Menu(i).BackColor = SystemColors.ControlDarkDark
+        Next
+        Panely(krok - 1).Location = New Point(panelLeft.Width, Panel1.Height)
+        Panely(krok - 1).Visible = True
+        Menu(krok - 1).BackColor = Color.SteelBlue
+        lblMenuProgress.Text = Nadpisy(krok - 1)
+        DetailLog("Krok", krok)
+    End Sub
+
+    Private Sub radFull_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radFull.CheckedChanged
+        FullInstall = radFull.Checked
+    End Sub
+#End Region
+
+#Region "Okno"
+    Private Sub btnPatch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPatch.Click
+        'Uživatel vybere složku, do které se vytvoří složka programu
+        If PathDialog.ShowDialog() = DialogResult.OK Then
+            txtPatch.Text = Path.Combine(PathDialog.SelectedPath, JmenoSlozkyProgramu)
+        End If
+    End Sub
+
+    Private Sub vypnout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vypnout.Click
+        dlgResult = MessageBox.Show(UkoncitText, JmenoProgramu, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        If dlgResult = DialogResult.Yes Then
+            DetailLogOnlyText("Instalace ukončena uživatelem")
+            objWriter.Close()
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub minimize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles minimize.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    'Okno nemá okraj, posouvá se tažením za panel s nadpisem.
+    Private Sub Panel1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseDown
+        X = Control.MousePosition.X - Me.Location.X
+        Y = Control.MousePosition.Y - Me.Location.Y
+    End Sub
+
+    Private Sub Panel1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseMove
+        If e.Button = MouseButtons.Left Then
+            Point = Control.MousePosition
+            Point.Offset(-X, -Y)
+            Me.Location = Point
+        End If
+    End Sub
+#End Region
+
+#Region "Jazyk"
+    Private Sub NastavCZ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NastavCZ.Click
+        NastavJazyk("CZ")
+    End Sub
+
+    Private Sub NastavEN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NastavEN.Click
+        NastavJazyk("EN")
+    End Sub
+
+    'Nastaví texty průvodce v češtině ("CZ") nebo v angličtině ("EN").
+    Public Sub NastavJazyk(ByVal jazyk As String)
+        PouzivanyJazyk = jazyk
+        If jazyk = "CZ" Then
+            Vitejte = "VÍTEJTE"
+            Zpusob = "ZPŮSOB INSTALACE"
+            Potrebne = "POŽADAVKY"
+            Downloading = "STAHOVÁNÍ"
+            Install = "INSTALACE"
+            FControl = "ZÁVĚREČNÁ KONTROLA"
+            Finish = "DOKONČENÍ"
+            Dalsi = "DALŠÍ"
+            Predchozi = "ZPĚT"
+            Stazeno = "Staženo"
+            Nainstalovano = "Nainstalováno"
+            Instaluji = "Instaluji..."
+            CekamInstall = "Čekám na dokončení instalace..."
+            DokoncenInstall = "Instalace dokončena"
+            FinalTextForCHK = "Otevřít složku s programem"
+            FinalTextForCHK2 = "Spustit " & JmenoProgramu
+            RestartNeed = "Pro dokončení instalace Internet Exploreru je nutné restartovat počítač."
+            ErrorFolder = "Nepodařilo se vytvořit složku pro instalaci."
+            NoConnect = "Nepodařilo se připojit k serveru. Zkontrolujte připojení k internetu a nastavení proxy serveru."
+            UkoncitText = "Opravdu chcete ukončit instalaci?"
+            ChybaPriStahovani = "Při stahování souboru nastala chyba."
+            ChybovaHlaska_ServicePack2 = "Pro instalaci Microsoft SQL Server je nutné nainstalovat Service Pack 2."
+            ChybovaHlaska_ServicePack3 = "Pro instalaci Microsoft SQL Server je nutné nainstalovat Service Pack 3."
+        Else
+            Vitejte = "WELCOME"
+            Zpusob = "INSTALLATION TYPE"
+            Potrebne = "REQUIREMENT"
+            Downloading = "DOWNLOADING"
+            Install = "INSTALLING"
+            FControl = "FINAL CONTROL"
+            Finish = "FINISH"
+            Dalsi = "NEXT"
+            Predchozi = "BACK"
+            Stazeno = "Downloaded"
+            Nainstalovano = "Installed"
+            Instaluji = "Installing..."
+            CekamInstall = "Waiting for the installation to finish..."
+            DokoncenInstall = "Installation finished"
+            FinalTextForCHK = "Open the program folder"
+            FinalTextForCHK2 = "Run " & JmenoProgramu
+            RestartNeed = "The computer must be restarted to finish the installation of Internet Explorer."
+            ErrorFolder = "The installation folder could not be created."
+            NoConnect = "The server could not be reached. Check the internet connection and the proxy server settings."
+            UkoncitText = "Do you really want to quit the installation?"
+            ChybaPriStahovani = "An error occurred while downloading a file."
+            ChybovaHlaska_ServicePack2 = "Microsoft SQL Server needs Service Pack 2 to be installed."
+            ChybovaHlaska_ServicePack3 = "Microsoft SQL Server needs Service Pack 3 to be installed."
+        End If
+        WelcomeMessageCZ.Visible = (jazyk = "CZ")
+        WelcomeMessageEN.Visible = (jazyk <> "CZ")
+        'Levé menu a nadpisy kroků
+        lblVitejte.Text = Vitejte
+        lblZpusobInstalace.Text = Zpusob
+        grpMethod.Text = Zpusob
+        lblPotrebne.Text = Potrebne
+        grpCheck.Text = Potrebne
+        lblStahovani.Text = Downloading
+        grpDownload.Text = Downloading
+        lblInstalace.Text = Install
+        grpInstall.Text = Install
+        lblFinalControl.Text = FControl
+        grpFControl.Text = FControl
+        lblFinish.Text = Finish
+        For Each Tlacitko As Button In New Button() {nextWelcome, nextMethod, nextCheck}
+            Tlacitko.Text = Dalsi
+        Next
+        For Each Tlacitko As Button In New Button() {backMethod, backCheck, backDownload}
+            Tlacitko.Text = Predchozi
+        Next
+        For Each Popisek As Label In New Label() {lblStazenoPDF, lblStazenoIE, lblStazenoSQL, lblStazenoProgram}
+            Popisek.Text = Stazeno
+        Next
+        For Each Popisek As Label In New Label() {lblInstalled1, lblInstalled2, lblInstalled3, lblInstalled4}
+            Popisek.Text = Nainstalovano
+        Next
+        chkFOtevrit.Text = FinalTextForCHK
+        chkFPortex.Text = FinalTextForCHK2
+        If CisloProgresiku > 0 Then
+            DesignProgressStep(CisloProgresiku)
+        End If
+    End Sub
 #End Region
 
 End Class
