@@ -450,7 +450,11 @@ Partial Public Class Hlavni
     Private Sub buttonFinish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonFinish.Click
         If chkFOtevrit.Checked = True Then
             'Otevře složku s programem tak, jak složky otevírá systém
-            Process.Start(CestaKInstalaci)
+            Try
+                Process.Start(CestaKInstalaci)
+            Catch ex As Exception
+                DetailLog("Nepodařilo se mi otevřít složku s programem", ex.Message)
+            End Try
         End If
         If chkFPortex.Checked = True Then
             Spust(SouborProgramu())

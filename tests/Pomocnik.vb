@@ -60,6 +60,7 @@ Public Module Pomocnik
 
     'Zavře průvodce, který zůstal otevřený, i s jeho logem a dialogem.
     Public Sub ZavriPruvodce()
+        If Casovac IsNot Nothing Then Casovac.Dispose()
         If Global.InstallEviNor.My.MyProject.Forms.Hlavni.objWriter IsNot Nothing Then
             Global.InstallEviNor.My.MyProject.Forms.Hlavni.objWriter.Close()
         End If
@@ -83,15 +84,17 @@ Public Module Pomocnik
         AddHandler Casovac.Tick,
             Sub()
                 Dim Dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                If Dialog Is Nothing Then Return
                 If Fronta.Count = 0 Then
-                    Casovac.Dispose()
-                ElseIf Dialog IsNot Nothing Then
-                    Dim Tlacitko As Button = NajdiTlacitko(Dialog, Fronta.Peek())
-                    If Tlacitko IsNot Nothing Then
-                        Fronta.Dequeue()
-                        'Stisk až po návratu z časovače, aby časovač odpověděl i dialogu, který stisk otevře
-                        Tlacitko.BeginInvoke(New MethodInvoker(AddressOf Tlacitko.PerformClick))
-                    End If
+                    'Dialog, který test nečeká, zavře, aby test neuvázl
+                    Dialog.BeginInvoke(New MethodInvoker(AddressOf Dialog.Close))
+                    Return
+                End If
+                Dim Tlacitko As Button = NajdiTlacitko(Dialog, Fronta.Peek())
+                If Tlacitko IsNot Nothing Then
+                    Fronta.Dequeue()
+                    'Stisk až po návratu z časovače, aby časovač odpověděl i dialogu, který stisk otevře
+                    Tlacitko.BeginInvoke(New MethodInvoker(AddressOf Tlacitko.PerformClick))
                 End If
             End Sub
         Casovac.Start()
