@@ -16,9 +16,9 @@ Partial Public Class Hlavni
             ElseIf InStr(WindowsVersion, "Windows 7") Then
                 DetailLog("Použitá architektura pro MSSQL Server", Architektura)
             ElseIf InStr(WindowsVersion, "Windows Vista") Then
-                ' Only the exact text "Service Pack 1" blocks the install, and only when SQL
+                ' No service pack ("") or "Service Pack 1" blocks the install, but only when SQL
                 ' Server is not already present.
-                If ServicePack = "Service Pack 1" And MameSQL = False Then
+                If (ServicePack = "" Or ServicePack = "Service Pack 1") And MameSQL = False Then
                     DetailLog("Chyba u operačního systému", ChybovaHlaska_ServicePack2)
                     MsgBox(ChybovaHlaska_ServicePack2)
                     DesignProgressStep(2)
@@ -44,7 +44,7 @@ Partial Public Class Hlavni
             ElseIf InStr(WindowsVersion, "Windows Server 2008 R2") Then
                 DetailLog("Použitá architektura pro MSSQL Server", Architektura)
             ElseIf InStr(WindowsVersion, "Windows Server 2008") Then
-                If ServicePack = "Service Pack 1" And MameSQL = False Then
+                If (ServicePack = "" Or ServicePack = "Service Pack 1") And MameSQL = False Then
                     DetailLog("Chyba u operačního systému", ChybovaHlaska_ServicePack2)
                     MsgBox(ChybovaHlaska_ServicePack2)
                     DesignProgressStep(2)
@@ -55,7 +55,7 @@ Partial Public Class Hlavni
             ElseIf InStr(WindowsVersion, "Windows Server 2012") Then
                 DetailLog("Použitá architektura pro MSSQL Server", Architektura)
             ElseIf InStr(WindowsVersion, "Windows Server 2003") Then
-                If ServicePack = "Service Pack 1" And MameSQL = False Then
+                If (ServicePack = "" Or ServicePack = "Service Pack 1") And MameSQL = False Then
                     DetailLog("Chyba u operačního systému", ChybovaHlaska_ServicePack2)
                     MsgBox(ChybovaHlaska_ServicePack2)
                     DesignProgressStep(2)
@@ -106,12 +106,13 @@ Partial Public Class Hlavni
 
         '================================== Zkontroluje a odstraní starou instalaci ==================================
         DetailLog("Zvolená cesta pro instalaci", CestaKInstalaci)
-        ' An empty path is treated as not existing, so nothing is deleted.
-        If Directory.Exists(CestaKInstalaci) Then
+        ' An empty path is treated as not existing, so nothing is deleted. A folder is deleted only
+        ' when it holds the program of an earlier install (full or restricted); any other folder stays.
+        If File.Exists(Path.Combine(CestaKInstalaci, JmenoProgramu & ".exe")) Or File.Exists(Path.Combine(CestaKInstalaci, JmenoSouboruProOmezenouVerzi & ".exe")) Then
             DetailLogOnlyText("Tato složka již existuje")
             Try
-                ' The whole folder is deleted recursively before the connection test. If that test
-                ' is cancelled, the old install is already gone.
+                ' The folder of the old install is deleted recursively before the connection test. If
+                ' that test is cancelled, the old install is already gone.
                 Directory.Delete(CestaKInstalaci, True)
                 DetailLogOnlyText("Složka pro instalaci smazána")
             Catch ex As Exception

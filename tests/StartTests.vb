@@ -80,7 +80,13 @@ Public Class NextMethodTests
     <Fact>
     Public Sub ExistingInstallFolderIsDeletedBeforeConnectionTest()
         Dim Pruvodce As Hlavni = NaKroku2("Microsoft Windows 7 Professional", "")
+        'Složka bez dřívější instalace zůstane i s cizími soubory
         Directory.CreateDirectory(Pruvodce.txtPatch.Text)
+        File.WriteAllText(Path.Combine(Pruvodce.txtPatch.Text, "dopis.txt"), "")
+        Odpovidej("Zrušit")
+        Pruvodce.nextMethod.PerformClick()
+        Assert.True(File.Exists(Path.Combine(Pruvodce.txtPatch.Text, "dopis.txt")))
+
         File.WriteAllText(Path.Combine(Pruvodce.txtPatch.Text, "EviNor.exe"), "old")
         Odpovidej("Zrušit")
         Pruvodce.nextMethod.PerformClick()
