@@ -126,9 +126,7 @@ Partial Public Class Hlavni
 
         ' Only OK from the connection test moves on to step 3. Any other result keeps the user on
         ' this step.
-        Dim dr As DialogResult = testconnect.ShowDialog()
-        If dr = DialogResult.OK Then
-        Else
+        If testconnect.ShowDialog() <> DialogResult.OK Then
             Exit Sub
         End If
         DesignProgressStep(3)
@@ -192,7 +190,7 @@ Partial Public Class Hlavni
             ' Sizes use decimal megabytes: 52,428,800 bytes / 1,000,000 = 52.4288, shown as "52.43
             ' MB". Each lookup is a blocking web request on the UI thread, so the form stops
             ' responding until it returns.
-            lblSizePDF.Text = Math.Round(Convert.ToDouble(CheckSizeOnWeb(LinkPDF) / 1000000), 2) & " MB"
+            lblSizePDF.Text = Math.Round(CheckSizeOnWeb(LinkPDF) / 1000000, 2) & " MB"
         End If
         'Vyhodnocení IE prohlížeče s předáním proměnných
         If MameIE = True Then
@@ -214,7 +212,7 @@ Partial Public Class Hlavni
             lblStazenoIE.Visible = False
             lblSizeTextIE.Visible = True
             lblSizeIE.Visible = True
-            lblSizeIE.Text = Math.Round(Convert.ToDouble(CheckSizeOnWeb(LinkInternetExplorer) / 1000000), 2) & " MB"
+            lblSizeIE.Text = Math.Round(CheckSizeOnWeb(LinkInternetExplorer) / 1000000, 2) & " MB"
         End If
         'Vyhodnocení SQL databáze s předáním proměnných
         If MameSQL = True Then
@@ -237,7 +235,7 @@ Partial Public Class Hlavni
             lblStazenoSQL.Visible = False
             lblSizeTextSQL.Visible = True
             lblSizeSQL.Visible = True
-            lblSizeSQL.Text = Math.Round(Convert.ToDouble(CheckSizeOnWeb(AktivniLinkMSSQL) / 1000000), 2) & " MB"
+            lblSizeSQL.Text = Math.Round(CheckSizeOnWeb(AktivniLinkMSSQL) / 1000000, 2) & " MB"
         End If
         'Vyhodnocení programu Evidence norem s předáním proměnných
         lblDownProgram.ForeColor = Color.LightCoral
@@ -252,9 +250,9 @@ Partial Public Class Hlavni
         If FullInstall = True Then
             ' The full and restricted installs download different packages, so the size shown
             ' follows FullInstall.
-            lblSizeProgram.Text = Math.Round(Convert.ToDouble(CheckSizeOnWeb(LinkProgram_Full) / 1000000), 2) & " MB"
+            lblSizeProgram.Text = Math.Round(CheckSizeOnWeb(LinkProgram_Full) / 1000000, 2) & " MB"
         Else
-            lblSizeProgram.Text = Math.Round(Convert.ToDouble(CheckSizeOnWeb(LinkProgram_Omez) / 1000000), 2) & " MB"
+            lblSizeProgram.Text = Math.Round(CheckSizeOnWeb(LinkProgram_Omez) / 1000000, 2) & " MB"
         End If
         DesignProgressStep(4)
     End Sub
@@ -291,10 +289,8 @@ Partial Public Class Hlavni
         ' Windows credentials are sent to the target server.
         If MameProxy = True Then
             'Připojí se s využitím proxy
-            Dim Proxy As New WebProxy(ProxyServer)
-            Request.Proxy = Proxy
-            Dim NC As New NetworkCredential(ProxyJmeno, ProxyPass)
-            Request.Proxy.Credentials = NC
+            Request.Proxy = New WebProxy(ProxyServer)
+            Request.Proxy.Credentials = New NetworkCredential(ProxyJmeno, ProxyPass)
         Else
             Request.Credentials = CredentialCache.DefaultCredentials
         End If
