@@ -4,7 +4,7 @@ Imports System.IO
 Partial Public Class Hlavni
     Inherits System.Windows.Forms.Form
 
-#Region "Metody k prvnímu kroku"
+#Region "Metody k prvnímu precteno"
     Private Sub nextMethod_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nextMethod.Click
         'Získá cestu kam chce uživatel program nainstalovat
         CestaKInstalaci = txtPatch.Text
@@ -367,17 +367,17 @@ Partial Public Class Hlavni
             Delka = WRes.ContentLength
             StreamFile = New FileStream(Path.Combine(CestaKInstalaci, Path.GetFileName(linkAdress)), FileMode.Create)
             Dim Odezva As Stream = WRes.GetResponseStream
-            ReDim buffe(8191)
+            ReDim buffer(8191)
             pozice = 0
             last = 0
             lastUpdate = DateTime.Now
             prgDown.Maximum = 100
             prgDown.Value = 0
             Do
-                kroku = Odezva.Read(buffe, 0, buffe.Length)
-                If kroku = 0 Then Exit Do
-                StreamFile.Write(buffe, 0, kroku)
-                pozice += kroku
+                precteno = Odezva.Read(buffer, 0, buffer.Length)
+                If precteno = 0 Then Exit Do
+                StreamFile.Write(buffer, 0, precteno)
+                pozice += precteno
                 If Delka > 0 Then prgDown.Value = CInt(pozice * 100 / Delka)
                 'Rychlost se přepočítá jednou za sekundu a na konci stahování
                 If (DateTime.Now - lastUpdate).TotalSeconds >= 1 Or pozice = Delka Then

@@ -84,8 +84,8 @@ Partial Public Class Hlavni
     Public Delka As Long
     Public pozice As Long
     Public zbytek As Integer
-    Public buffe() As Byte
-    Public kroku As Integer
+    Public buffer() As Byte
+    Public precteno As Integer
     Public last As Long = 0
     Public s() As String
     Public lastUpdate As DateTime
