@@ -4,7 +4,7 @@ Imports System.IO
 Partial Public Class Hlavni
     Inherits System.Windows.Forms.Form
 
-#Region "Metody k prvnímu precteno"
+#Region "Metody k prvnímu kroku"
     Private Sub nextMethod_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nextMethod.Click
         'Získá cestu kam chce uživatel program nainstalovat
         CestaKInstalaci = txtPatch.Text
